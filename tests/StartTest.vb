@@ -2,7 +2,7 @@ Public Class StartTest
     <Fact>
     Public Sub StartShowsMainFormAndSavesSettingsOnExit()
         Dim caption As String = Nothing, saved As Boolean
-        AddHandler AppHelpers.Settings.SettingsSaving, Sub() saved = True
+        AddHandler Global.My.Settings.SettingsSaving, Sub() saved = True
         AddHandler Application.Idle, Sub()
                                          If Application.OpenForms.Count = 0 Then Return
                                          caption = Application.OpenForms(0).Text
